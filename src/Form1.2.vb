@@ -4,6 +4,15 @@ Imports ZedGraph
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim DC1, DC2 As String
+    Dim baud_rate As Integer
+    Dim port_name As String
+    Dim ch0_flag, ch1_flag, ch2_flag, ch3_flag, ch4_flag, ch5_flag, ch6_flag, ch7_flag As Integer
+    Dim ch0_flag_t2, ch1_flag_t2, ch2_flag_t2, ch3_flag_t2, ch4_flag_t2, ch5_flag_t2, ch6_flag_t2, ch7_flag_t2 As Integer
+    Dim sample_0, sample_1, sample_2, sample_3, sample_4, sample_5, sample_6, sample_7 As Double
+    ' Until Save As chooses a file, the acquired values go to no file.
+    Dim sw As StreamWriter = New StreamWriter(Stream.Null)
+
     'In this Sub, I setup an initial GraphPane and some other elements.
     '
     Private Sub CreateGraph(ByVal zgc As ZedGraphControl)
@@ -54,7 +63,7 @@ Partial Public Class Form1
 
 
     Private Sub Form1_Load(ByVal sender As System.Object, _
-                                     ByVal e As System.EventArgs)
+                                     ByVal e As System.EventArgs) Handles MyBase.Load
         ToolStripStatusLabel1.Text = "Status: Ready"
         ' With the USB board selected, the baud-rate menu is disabled, so this 9600 default stays
         ' in use for Connect.
@@ -188,7 +197,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
-
+        SaveFileDialog1.ShowDialog()
     End Sub
 
     Private Sub ConnectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConnectionToolStripMenuItem.Click
@@ -292,8 +301,7 @@ Partial Public Class Form1
         ' ch0_flag_t2 records whether continuous channel 0 acquisition on Timer2 is running, and
         ' each click flips it.
         If ch0_flag_t2 = 0 Then
-            ' "E0" asks the board for channel 0, and ch0_flag marks one reply byte as pending.
-            SerialPort1.Write("E0")
+            ' ch0_flag makes each Timer2 tick ask the board for channel 0 and read its reply.
             ch0_flag = 1
             Timer2.Enabled = True
             ch0_flag_t2 = 1

@@ -104,7 +104,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If ch1_flag_t2 = 0 Then
-            SerialPort1.Write("E1")
             ch1_flag = 1
             Timer2.Enabled = True
             ch1_flag_t2 = 1
@@ -117,7 +116,6 @@ Partial Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If ch2_flag_t2 = 0 Then
-            SerialPort1.Write("E2")
             ch2_flag = 1
             Timer2.Enabled = True
             ch2_flag_t2 = 1
@@ -130,7 +128,6 @@ Partial Public Class Form1
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If ch3_flag_t2 = 0 Then
-            SerialPort1.Write("E3")
             ch3_flag = 1
             Timer2.Enabled = True
             ch3_flag_t2 = 1
@@ -143,7 +140,6 @@ Partial Public Class Form1
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If ch4_flag_t2 = 0 Then
-            SerialPort1.Write("E4")
             ch4_flag = 1
             Timer2.Enabled = True
             ch4_flag_t2 = 1
@@ -157,7 +153,6 @@ Partial Public Class Form1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If ch5_flag_t2 = 0 Then
-            SerialPort1.Write("E5")
             ch5_flag = 1
             Timer2.Enabled = True
             ch5_flag_t2 = 1
@@ -201,7 +196,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
-
+        sw.Close()
+        sw = New StreamWriter(SaveFileDialog1.FileName)
+        ' Each value reaches the file as soon as it shows in its box.
+        sw.AutoFlush = True
     End Sub
 
     Private Sub ZedGraphControl1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)

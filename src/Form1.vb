@@ -9,6 +9,7 @@ Imports System.Enum
 Imports ZedGraph
 
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -1313,6 +1314,7 @@ Partial Public Class Form1
     End Sub
 
     'Controls
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents cmdDuty1 As System.Windows.Forms.Button
     ''' <summary>
