@@ -1,4 +1,3 @@
-
 ''' <summary>
 ''' Continuous acquisition on Timer2, the sample frequency, the save file and Exit.
 ''' </summary>

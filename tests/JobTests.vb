@@ -1,4 +1,3 @@
-
 ''' <summary>
 ''' One test for each job of the program, through Form1 and form2's default instances, with the
 ''' tests playing the board on the other end of the line (Line.vb).
