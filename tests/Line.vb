@@ -106,17 +106,21 @@ Friend Module Line
 
     Private Sub Answer()
         Dim previous = 0
-        Do
-            Dim value = board.ReadByte()
-            SyncLock arrived
-                arrived.Append(ChrW(value))
-            End SyncLock
-            If previous = AscW("E"c) AndAlso value >= AscW("0"c) AndAlso value <= AscW("7"c) Then
-                board.Write(New Byte() {Readings(value - AscW("0"c))}, 0, 1)
-            ElseIf previous = AscW("X"c) AndAlso value = AscW("0"c) Then
-                board.Write(New Byte() {Presence}, 0, 1)
-            End If
-            previous = value
-        Loop
+        Try
+            Do
+                Dim value = board.ReadByte()
+                SyncLock arrived
+                    arrived.Append(ChrW(value))
+                End SyncLock
+                If previous = AscW("E"c) AndAlso value >= AscW("0"c) AndAlso value <= AscW("7"c) Then
+                    board.Write(New Byte() {Readings(value - AscW("0"c))}, 0, 1)
+                ElseIf previous = AscW("X"c) AndAlso value = AscW("0"c) Then
+                    board.Write(New Byte() {Presence}, 0, 1)
+                End If
+                previous = value
+            Loop
+        Catch ex As Exception
+            ' The line ends at the process's exit: socat is killed and the port is closed.
+        End Try
     End Sub
 End Module
