@@ -50,6 +50,8 @@ Partial Public Class Form1
     ''' blocks the UI thread until a byte arrives or the port's ReadTimeout expires.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        ' With the port closed (before Connect, after Disconnect) a tick polls nothing.
+        If SerialPort1.IsOpen = False Then Exit Sub
         If ch0_flag = 1 Then
             SerialPort1.Write("E0")
             sample_0 = SerialPort1.ReadByte

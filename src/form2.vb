@@ -34,11 +34,11 @@ Public Class form2
     End Sub
 
     ''' <summary>
-    ''' The reply to X0 is read once, on the first tick 500 ms after the request, and stopping
-    ''' Timer1 here ends the check.
+    ''' The reply to X0 is read once, if it has come, on the first tick 500 ms after the request,
+    ''' and stopping Timer1 here ends the check.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        check_comm = Form1.SerialPort1.ReadByte
+        If Form1.SerialPort1.BytesToRead > 0 Then check_comm = Form1.SerialPort1.ReadByte Else check_comm = 0
 
         '***** VERIFICA SE IL DISPOSITIVO HA RISPOSTO ENTRO IL TEMPO STABILITO DALL'INTERVALLO DEL TIMER AL 'COMANDO X0'
         Timer1.Enabled = False

@@ -17,6 +17,8 @@ Public Class AcquisitionTests
         Pump(Function() False, 200)
         form.Button1.PerformClick()
         form.Button2.PerformClick()
+        Assert.Equal("1.90V", form.Label1.Text)
+        Assert.Equal("2.85V", form.Label2.Text)
         Dim lines = File.ReadAllLines(saved)
         Dim first = Array.IndexOf(lines, "2.85")
         Assert.True(first > 0)
@@ -24,6 +26,21 @@ Public Class AcquisitionTests
         Dim ticks = lines.Skip(first - 1).ToArray()
         Assert.True(ticks.Length >= 4)
         Assert.Equal(Enumerable.Range(0, ticks.Length).Select(Function(index) If(index Mod 2 = 0, "1.90", "2.85")), ticks)
+    End Sub
+
+    <Fact>
+    Public Sub ContinuousAcquisition_PausesWhileDisconnected()
+        Dim form = ConnectedForm1()
+        Readings(0) = 100
+        form.Button1.PerformClick()
+        Pump(Function() form.Label1.Text = "1.90V")
+        form.DisconnectToolStripMenuItem.PerformClick()
+        form.Label1.Text = ""
+        Pump(Function() False, 300)
+        form.ConnectToolStripMenuItem.PerformClick()
+        Pump(Function() form.Label1.Text = "1.90V")
+        Assert.Equal("1.90V", form.Label1.Text)
+        form.Button1.PerformClick()
     End Sub
 
     <Fact>

@@ -185,6 +185,16 @@ Public Class JobTests
             Assert.Equal("X0", Received(2))
             Pump(Function() box.lblCheckComm.Text <> "Comunicazione attiva")
             Assert.Equal("Comunicazione non attiva", box.lblCheckComm.Text)
+
+            ' A board that never answers: the check does not wait for it (the timeout only keeps
+            ' a wait from stalling the run).
+            Presence = Nothing
+            form.SerialPort1.ReadTimeout = 2000
+            box.lblCheckComm.Text = ""
+            box.cmdCheckComm.PerformClick()
+            Assert.Equal("X0", Received(2))
+            Pump(Function() box.lblCheckComm.Text <> "")
+            Assert.Equal("Comunicazione non attiva", box.lblCheckComm.Text)
         Finally
             Presence = 65
         End Try

@@ -2,13 +2,13 @@
 ''' The tests' end of the serial line. A socat pty pair links COM3, which the program opens in
 ''' the working directory, to "board", which the tests open: they play the board there. A
 ''' reader thread keeps every byte the board gets, and answers E0 ... E7 with that channel's
-''' reading and X0 with the presence byte, so that the program's ReadByte has its reply even
-''' while the message loop is blocked in it.
+''' reading and X0 with the presence byte (if any), so that the program's ReadByte has its
+''' reply even while the message loop is blocked in it.
 ''' </summary>
 Friend Module Line
 
     Friend ReadOnly Readings(7) As Byte
-    Friend Presence As Byte = 65
+    Friend Presence As Byte? = 65
     Private ReadOnly arrived As New System.Text.StringBuilder
     Private board As SerialPort
 
@@ -114,8 +114,8 @@ Friend Module Line
                 End SyncLock
                 If previous = AscW("E"c) AndAlso value >= AscW("0"c) AndAlso value <= AscW("7"c) Then
                     board.Write(New Byte() {Readings(value - AscW("0"c))}, 0, 1)
-                ElseIf previous = AscW("X"c) AndAlso value = AscW("0"c) Then
-                    board.Write(New Byte() {Presence}, 0, 1)
+                ElseIf previous = AscW("X"c) AndAlso value = AscW("0"c) AndAlso Presence.HasValue Then
+                    board.Write(New Byte() {Presence.Value}, 0, 1)
                 End If
                 previous = value
             Loop
