@@ -386,14 +386,14 @@ Partial Public Class Form1
     ''' CheckedChanged fires both when a button becomes checked and when it is cleared. So each
     ''' handler in these pairs also sends its command when its partner is chosen.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles D0_on.CheckedChanged
+    Private Sub D0_on_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles D0_on.CheckedChanged
         ' Each digital output has its own letter followed by "1" or "0". D0 uses "G".
         SerialPort1.Write("G1")
 
     End Sub
 
    
-    Private Sub RadioButton2_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles D0_off.CheckedChanged
+    Private Sub D0_off_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles D0_off.CheckedChanged
         SerialPort1.Write("G0")
     End Sub
 

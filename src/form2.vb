@@ -17,7 +17,7 @@ Public Class form2
         Me.Hide()
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCheckComm.Click
+    Private Sub lblCheckComm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCheckComm.Click
 
     End Sub
 
