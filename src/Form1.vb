@@ -25,7 +25,7 @@ Partial Public Class Form1
         myPane.XAxis.Title.Text = "X Value"
         myPane.YAxis.Title.Text = "My Y Axis"
 
-        Dim list As Object = New PointPairList()
+        Dim list As New PointPairList()
         'Add the data point list to the chart as a new curve
         Dim myCurve As LineItem = myPane.AddCurve("My Curve", list,
                                                   Color.Blue, SymbolType.None)
